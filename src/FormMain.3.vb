@@ -7,6 +7,146 @@ Partial Public Class FormMain
 
 #Region " View Exp menu "
 
+    Private Sub UpdateView()
+        Dim index As Integer
+        Dim EndLine As Integer
+        Dim ExpString As String
+        Dim Num As Integer
+
+        index = DataGridView1.RowCount
+        EndLine = 2
+        ExpString = ""
+
+        FormView.TextBox1.Text = CameraModel & ControlChars.CrLf
+        If DataGridView1.Rows(index - 1).Cells(0).Value <> "" Then
+            EndLine = 1
+        End If
+        For Num = 0 To DataGridView1.RowCount - EndLine
+            FormView.TextBox1.Text = FormView.TextBox1.Text & ExpString & "Delay=" & DataGridView1.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView1.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView1.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView1.Rows(Num).Cells(3).Value & ", " & "ISO=" & DataGridView1.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView1.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView1.Rows(Num).Cells(6).Value & ", " & "Av=" & DataGridView1.Rows(Num).Cells(7).Value & ", " & "Quality=" & DataGridView1.Rows(Num).Cells(8).Value & ", " & "Focus=" & DataGridView1.Rows(Num).Cells(9).Value & ","
+            ExpString = ControlChars.CrLf
+        Next
+
+    End Sub
+    Private Sub UpdateView2()
+        Dim index As Integer
+        Dim EndLine As Integer
+        Dim ExpString As String
+        Dim Num As Integer
+
+        index = DataGridView2.RowCount
+        EndLine = 2
+        ExpString = ""
+
+        FormView.TextBox1.Text = CameraModel & ControlChars.CrLf
+        If DataGridView2.Rows(index - 1).Cells(0).Value <> "" Then
+            EndLine = 1
+        End If
+        For Num = 0 To DataGridView2.RowCount - EndLine
+            FormView.TextBox1.Text = FormView.TextBox1.Text & ExpString & "Delay=" & DataGridView2.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView2.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView2.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView2.Rows(Num).Cells(3).Value & ", " & "Gain=" & DataGridView2.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView2.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView2.Rows(Num).Cells(6).Value & ", " & "Filter=" & DataGridView2.Rows(Num).Cells(7).Value & ", " & "Bin=" & DataGridView2.Rows(Num).Cells(8).Value & ", " & "Size=" & DataGridView2.Rows(Num).Cells(9).Value & ", " & "Focus=" & DataGridView2.Rows(Num).Cells(10).Value & ","
+            ExpString = ControlChars.CrLf
+        Next
+
+    End Sub
+    Private Sub UpdateView3()
+        Dim index As Integer
+        Dim EndLine As Integer
+        Dim ExpString As String
+        Dim Num As Integer
+
+        index = DataGridView3.RowCount
+        EndLine = 2
+        ExpString = ""
+
+        FormView.TextBox1.Text = CameraModel & ControlChars.CrLf
+        If DataGridView3.Rows(index - 1).Cells(0).Value <> "" Then
+            EndLine = 1
+        End If
+        For Num = 0 To DataGridView3.RowCount - EndLine
+            FormView.TextBox1.Text = FormView.TextBox1.Text & ExpString & "Delay=" & DataGridView3.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView3.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView3.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView3.Rows(Num).Cells(3).Value & ", " & "Gain=" & DataGridView3.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView3.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView3.Rows(Num).Cells(6).Value & ", " & "Filter=" & DataGridView3.Rows(Num).Cells(7).Value & ", " & "Bin=" & DataGridView3.Rows(Num).Cells(8).Value & ", " & "Size=" & DataGridView3.Rows(Num).Cells(9).Value & ", " & "Focus=" & DataGridView3.Rows(Num).Cells(10).Value & ","
+            ExpString = ControlChars.CrLf
+        Next
+
+    End Sub
+    Private Sub UpdateView4()
+        Dim index As Integer
+        Dim EndLine As Integer
+        Dim ExpString As String
+        Dim Num As Integer
+
+        index = DataGridView4.RowCount
+        EndLine = 2
+        ExpString = ""
+
+        FormView.TextBox1.Text = CameraModel & ControlChars.CrLf
+        If DataGridView4.Rows(index - 1).Cells(0).Value <> "" Then
+            EndLine = 1
+        End If
+        For Num = 0 To DataGridView4.RowCount - EndLine
+            FormView.TextBox1.Text = FormView.TextBox1.Text & ExpString & "Delay=" & DataGridView4.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView4.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView4.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView4.Rows(Num).Cells(3).Value & ", " & "ISO=" & DataGridView4.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView4.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView4.Rows(Num).Cells(6).Value & ", " & "Av=" & DataGridView4.Rows(Num).Cells(7).Value & ", " & "Quality=" & DataGridView4.Rows(Num).Cells(8).Value & ", " & "Focus=" & DataGridView4.Rows(Num).Cells(9).Value & ","
+            ExpString = ControlChars.CrLf
+        Next
+
+    End Sub
+    Private Sub UpdateView5()
+        Dim index As Integer
+        Dim EndLine As Integer
+        Dim ExpString As String
+        Dim Num As Integer
+
+        index = DataGridView5.RowCount
+        EndLine = 2
+        ExpString = ""
+
+        FormView.TextBox1.Text = CameraModel & ControlChars.CrLf
+        If DataGridView5.Rows(index - 1).Cells(0).Value <> "" Then
+            EndLine = 1
+        End If
+        For Num = 0 To DataGridView5.RowCount - EndLine
+            FormView.TextBox1.Text = FormView.TextBox1.Text & ExpString & "Delay=" & DataGridView5.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView5.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView5.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView5.Rows(Num).Cells(3).Value & ", " & "Gain=" & DataGridView5.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView5.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView5.Rows(Num).Cells(6).Value & ", " & "Filter=" & DataGridView5.Rows(Num).Cells(7).Value & ", " & "Bin=" & DataGridView5.Rows(Num).Cells(8).Value & ", " & "Size=" & DataGridView5.Rows(Num).Cells(9).Value & ", " & "Focus=" & DataGridView5.Rows(Num).Cells(10).Value & ","
+            ExpString = ControlChars.CrLf
+        Next
+
+    End Sub
+    Private Sub UpdateView6()
+        Dim index As Integer
+        Dim EndLine As Integer
+        Dim ExpString As String
+        Dim Num As Integer
+
+        index = DataGridView6.RowCount
+        EndLine = 2
+        ExpString = ""
+
+        FormView.TextBox1.Text = CameraModel & ControlChars.CrLf
+        If DataGridView6.Rows(index - 1).Cells(0).Value <> "" Then
+            EndLine = 1
+        End If
+        For Num = 0 To DataGridView6.RowCount - EndLine
+            FormView.TextBox1.Text = FormView.TextBox1.Text & ExpString & "Delay=" & DataGridView6.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView6.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView6.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView6.Rows(Num).Cells(3).Value & ", " & "ISO=" & DataGridView6.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView6.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView6.Rows(Num).Cells(6).Value & ", " & "Av=" & DataGridView6.Rows(Num).Cells(7).Value & ", " & "Quality=" & DataGridView6.Rows(Num).Cells(8).Value & ", " & "Focus=" & DataGridView6.Rows(Num).Cells(9).Value & ","
+            ExpString = ControlChars.CrLf
+        Next
+
+    End Sub
+    Private Sub UpdateView7()
+        Dim index As Integer
+        Dim EndLine As Integer
+        Dim ExpString As String
+        Dim Num As Integer
+
+        index = DataGridView7.RowCount
+        EndLine = 2
+        ExpString = ""
+
+        FormView.TextBox1.Text = CameraModel & ControlChars.CrLf
+        If DataGridView7.Rows(index - 1).Cells(0).Value <> "" Then
+            EndLine = 1
+        End If
+        For Num = 0 To DataGridView7.RowCount - EndLine
+            FormView.TextBox1.Text = FormView.TextBox1.Text & ExpString & "Delay=" & DataGridView7.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView7.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView7.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView7.Rows(Num).Cells(3).Value & ", " & "Gain=" & DataGridView7.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView7.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView7.Rows(Num).Cells(6).Value & ", " & "Filter=" & DataGridView7.Rows(Num).Cells(7).Value & ", " & "Bin=" & DataGridView7.Rows(Num).Cells(8).Value & ", " & "Size=" & DataGridView7.Rows(Num).Cells(9).Value & ", " & "Focus=" & DataGridView7.Rows(Num).Cells(10).Value & ","
+            ExpString = ControlChars.CrLf
+        Next
+
+    End Sub
     Private Sub UpdateView8()
         Dim index As Integer
         Dim EndLine As Integer
@@ -17,7 +157,7 @@ Partial Public Class FormMain
         EndLine = 2
         ExpString = ""
 
-        ' CameraModel is the header of the last loaded file, whichever camera that was.
+        ' CameraModel is this tab's header, set by SetCameraModel or by the file last read.
         FormView.TextBox1.Text = CameraModel & ControlChars.CrLf
         ' A cell holding Nothing compares equal to "" here, so an untouched row counts as empty.
         If DataGridView8.Rows(index - 1).Cells(0).Value <> "" Then

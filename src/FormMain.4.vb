@@ -154,10 +154,13 @@ Partial Public Class FormMain
         End Try
 
         If Not Canceled Then
-            TempString = UCase(ImagesPlus_FileSpec)
+            ' Under Mono the backslashes become slashes, so that the folder to start in exists.
+            ImagesPlus_FileSpec = Replace(ImagesPlus_FileSpec, "\", IO.Path.DirectorySeparatorChar)
+            TempString = UCase(Replace(ImagesPlus_FileSpec, "/", "\"))
             ' Uppercasing makes the search case-insensitive. Example: "C:\IP\ImagesPlus.exe" gives
-            ' TrimLen 6 and a directory of "C:\IP\", with the trailing backslash kept. A chosen
-            ' file with another name gives TrimLen 0 and an empty directory.
+            ' TrimLen 6 and a directory of "C:\IP\", with the trailing backslash kept. A slash
+            ' counts as a backslash. A chosen file with another name gives TrimLen 0 and an empty
+            ' directory.
             TrimLen = InStr(TempString, "\IMAGESPLUS.EXE")
             ImagesPlusExeDirectory = Mid(ImagesPlus_FileSpec, 1, TrimLen)
             ImagesPlus_Dir = ImagesPlusExeDirectory
@@ -216,7 +219,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub DataGridView1_CellEnter(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DataGridView1_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellEnter
         'Copy reset values from previous row.
         If e.RowIndex = DataGridView1.RowCount - 1 AndAlso e.ColumnIndex = 0 Then 'Last row,  first cell.
             ' With no row above (index 0), nothing is copied.
@@ -328,7 +331,7 @@ Partial Public Class FormMain
         End If
     End Sub
 
-    Private Sub DataGridView1_CellLeave(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DataGridView1_CellLeave(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellLeave
         ' The commit comes first so the typed text is in Value before it is read below.
         DataGridView1.CommitEdit(DataGridViewDataErrorContexts.Commit)
         If e.ColumnIndex = 2 Then

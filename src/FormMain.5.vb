@@ -47,7 +47,6 @@ Partial Public Class FormMain
                             quan = 0
                         End If
                         etotal = etotal + exp * quan
-                        etotal = etotal + exp * quan
                         strQ = DataGridView1.Rows(k).Cells(0).Value
                         ' Cells 0 and 1 are multiplied by the frame count and added on top of the
                         ' exposure sum. A blank or non-numeric cell fails the conversion and ends
@@ -109,7 +108,6 @@ Partial Public Class FormMain
                         End If
                         etotal = etotal + exp * quan
                     Next
-                    etotal = etotal + exp * quan
                     strQ = DataGridView4.Rows(k).Cells(0).Value
                     etime = etotal + strQ * quan
                     strQ = DataGridView4.Rows(k).Cells(1).Value
@@ -302,7 +300,7 @@ Partial Public Class FormMain
     Private Sub SetCameraModel(ByVal Camera As Integer)
         ' Hidden first so that only the tab with its own case shows it again.
         ComboBoxZWO.Visible = False
-        ' An index with no case keeps the previous CameraModel and the previous visibility of
+        ' An index outside 0 to 7 keeps the previous CameraModel and the previous visibility of
         ' ComboBoxExp and ButtonSetExp.
         Select Case Camera
             Case 0
@@ -334,6 +332,10 @@ Partial Public Class FormMain
                 ComboBoxExp.Visible = False
                 ButtonSetExp.Visible = False
                 ComboBoxZWO.Visible = True
+            Case 7
+                CameraModel = Camera_ST2000XCM
+                ComboBoxExp.Visible = False
+                ButtonSetExp.Visible = False
         End Select
     End Sub
 

@@ -1,0 +1,35 @@
+Public Class TotalsTests
+
+    Private Function Totals(ByVal f As Form, ByVal camera As Integer, ByVal ParamArray rows()() As String) As String
+        Dim g = Grid(f, camera)
+        Click(f, "ButtonClear")
+        For Each r In rows
+            Click(f, "ButtonAddRow")
+            SetRow(g, g.RowCount - 2, r)
+        Next
+        Click(f, "ButtonExpTime")
+        Return Find(Of Label)(f, "LabelExpTime").Text
+    End Function
+
+    ''' <summary>Canon tabs count quoted seconds; the other tabs sum decimal seconds.</summary>
+    <Fact>
+    Public Sub TotalsOfCanonAndCcdTabs()
+        Dim f = StartForm()
+        For Each camera In {0, 3, 5}
+            Assert.Equal("300 seconds, h:m:s (0:05:00)", Totals(f, camera, {"0", "5", "1/250", "20"}, {"0", "5", "30""", "10"}))
+        Next
+        Assert.Equal("122 seconds, h:m:s (0:02:02)", Totals(f, 4, {"0", "0", "0.5", "3"}, {"0", "0", "60", "2"}))
+        Assert.Equal("3725 seconds, h:m:s (1:02:05)", Totals(f, 7, {"0", "0", "3725", "1"}))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub NonNumericFrameCountShowsTheConversionMessage()
+        Dim f = StartForm()
+        Dim text As String = Totals(f, 1, {"0", "0", "30", "ten"})
+        Assert.DoesNotContain("seconds", text)
+        Assert.Contains("ten", text)
+        f.Close()
+    End Sub
+
+End Class
