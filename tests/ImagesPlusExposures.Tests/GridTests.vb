@@ -22,7 +22,7 @@ Public Class GridTests
         Dim g = Grid(f, 5)
         Click(f, "ButtonAddRow")
         Assert.Equal(3, g.RowCount)
-        Assert.Equal(New String(9) {}.Select(Function(x) "").ToArray(), Row(g, 1))
+        Assert.Equal({"", "", "", "", "", "", "", "", "", ""}, Row(g, 1))
         g = Grid(f, 2)
         Click(f, "ButtonAddRow")
         Assert.Equal({"0", "", "", "", "", "", "", "", "", "", ""}, Row(g, 1))
