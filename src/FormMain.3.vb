@@ -234,8 +234,9 @@ Partial Public Class FormMain
                                 TabControl1.SelectedIndex = 7
                             Case Else
                                 StatusLabel1.Text = "Camera not supported: '" & CameraModel & "'"
+                                SetCameraModel(Camera)
                                 sr.Close()
-                                ' This leaves every grid and the view text as they were.
+                                ' This leaves every grid, the header and the view text as they were.
                                 Exit Sub
                         End Select
                         ' This clears the grid chosen by Camera, which is not the one cleared
@@ -245,6 +246,7 @@ Partial Public Class FormMain
                         ' This stops one short of the last piece because written lines end with a
                         ' comma, which leaves an empty final piece. For "Delay=0, Interval=5,"
                         ' Split gives three pieces and only indexes 0 and 1 are read.
+                        ReDim word(10)
                         For index = 0 To UBound(words) - 1
                             ' This keeps the text after the first "=". A field without "=" is kept
                             ' whole, since InStr returns 0. The space after each comma sits before

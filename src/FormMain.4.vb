@@ -115,6 +115,7 @@ Partial Public Class FormMain
                 ' Any failure, including failure to open the file, ends up in the status bar
                 ' rather than propagating.
                 StatusLabel1.Text = ex.Message
+                Writer?.Close()
             End Try
         End If
 

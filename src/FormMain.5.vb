@@ -48,10 +48,10 @@ Partial Public Class FormMain
                         End If
                         etotal = etotal + exp * quan
                         strQ = DataGridView1.Rows(k).Cells(0).Value
-                        ' Cells 0 and 1 are multiplied by the frame count and added on top of the
-                        ' exposure sum. A blank or non-numeric cell fails the conversion and ends
-                        ' up in the Catch.
-                        etime = etotal + strQ * quan
+                        ' Cells 0 and 1 are multiplied by the frame count and added, with the row's
+                        ' exposure, to the elapsed time. A blank or non-numeric cell fails the
+                        ' conversion and ends up in the Catch.
+                        etime = etime + exp * quan + strQ * quan
                         strQ = DataGridView1.Rows(k).Cells(1).Value
                         etime = etime + strQ * quan
                     Next
@@ -68,12 +68,12 @@ Partial Public Class FormMain
                         ' Assigning the Single product to the Integer total rounds it to a whole
                         ' second. For example, 0.5 s times 3 frames is 1.5, which becomes 2.
                         etotal = etotal + exp_single * quan
+                        strQ = DataGridView2.Rows(k).Cells(0).Value
+                        etime = etime + exp_single * quan + strQ * quan
+                        strQ = DataGridView2.Rows(k).Cells(1).Value
+                        etime = etime + strQ * quan
                     Next
                     etotal = etotal + exp * quan
-                    strQ = DataGridView2.Rows(k).Cells(0).Value
-                    etime = etotal + strQ * quan
-                    strQ = DataGridView2.Rows(k).Cells(1).Value
-                    etime = etime + strQ * quan
                 Case 2
                     For k = 0 To DataGridView3.RowCount - last_row
                         exp_single = DataGridView3.Rows(k).Cells(2).Value
@@ -83,12 +83,12 @@ Partial Public Class FormMain
                             quan = 0
                         End If
                         etotal = etotal + exp_single * quan
+                        strQ = DataGridView3.Rows(k).Cells(0).Value
+                        etime = etime + exp_single * quan + strQ * quan
+                        strQ = DataGridView3.Rows(k).Cells(1).Value
+                        etime = etime + strQ * quan
                     Next
                     etotal = etotal + exp * quan
-                    strQ = DataGridView3.Rows(k).Cells(0).Value
-                    etime = etotal + strQ * quan
-                    strQ = DataGridView3.Rows(k).Cells(1).Value
-                    etime = etime + strQ * quan
                 Case 3
                     For k = 0 To DataGridView4.RowCount - last_row
                         strE = DataGridView4.Rows(k).Cells(2).Value
@@ -107,11 +107,11 @@ Partial Public Class FormMain
                             quan = 0
                         End If
                         etotal = etotal + exp * quan
+                        strQ = DataGridView4.Rows(k).Cells(0).Value
+                        etime = etime + exp * quan + strQ * quan
+                        strQ = DataGridView4.Rows(k).Cells(1).Value
+                        etime = etime + strQ * quan
                     Next
-                    strQ = DataGridView4.Rows(k).Cells(0).Value
-                    etime = etotal + strQ * quan
-                    strQ = DataGridView4.Rows(k).Cells(1).Value
-                    etime = etime + strQ * quan
                 Case 4
                     For k = 0 To DataGridView5.RowCount - last_row
                         exp_single = DataGridView5.Rows(k).Cells(2).Value
@@ -121,12 +121,12 @@ Partial Public Class FormMain
                             quan = 0
                         End If
                         etotal = etotal + exp_single * quan
+                        strQ = DataGridView5.Rows(k).Cells(0).Value
+                        etime = etime + exp_single * quan + strQ * quan
+                        strQ = DataGridView5.Rows(k).Cells(1).Value
+                        etime = etime + strQ * quan
                     Next
                     etotal = etotal + exp * quan
-                    strQ = DataGridView5.Rows(k).Cells(0).Value
-                    etime = etotal + strQ * quan
-                    strQ = DataGridView5.Rows(k).Cells(1).Value
-                    etime = etime + strQ * quan
                 Case 5
                     For k = 0 To DataGridView6.RowCount - last_row
                         strE = DataGridView6.Rows(k).Cells(2).Value
@@ -146,7 +146,7 @@ Partial Public Class FormMain
                         End If
                         etotal = etotal + exp * quan
                         strQ = DataGridView6.Rows(k).Cells(0).Value
-                        etime = etotal + strQ * quan
+                        etime = etime + exp * quan + strQ * quan
                         strQ = DataGridView6.Rows(k).Cells(1).Value
                         etime = etime + strQ * quan
                     Next
@@ -159,12 +159,12 @@ Partial Public Class FormMain
                             quan = 0
                         End If
                         etotal = etotal + exp_single * quan
+                        strQ = DataGridView7.Rows(k).Cells(0).Value
+                        etime = etime + exp_single * quan + strQ * quan
+                        strQ = DataGridView7.Rows(k).Cells(1).Value
+                        etime = etime + strQ * quan
                     Next
                     etotal = etotal + exp * quan
-                    strQ = DataGridView7.Rows(k).Cells(0).Value
-                    etime = etotal + strQ * quan
-                    strQ = DataGridView7.Rows(k).Cells(1).Value
-                    etime = etime + strQ * quan
                 Case 7
                     For k = 0 To DataGridView8.RowCount - last_row
                         exp_single = DataGridView8.Rows(k).Cells(2).Value
@@ -174,12 +174,12 @@ Partial Public Class FormMain
                             quan = 0
                         End If
                         etotal = etotal + exp_single * quan
+                        strQ = DataGridView8.Rows(k).Cells(0).Value
+                        etime = etime + exp_single * quan + strQ * quan
+                        strQ = DataGridView8.Rows(k).Cells(1).Value
+                        etime = etime + strQ * quan
                     Next
                     etotal = etotal + exp * quan
-                    strQ = DataGridView8.Rows(k).Cells(0).Value
-                    etime = etotal + strQ * quan
-                    strQ = DataGridView8.Rows(k).Cells(1).Value
-                    etime = etime + strQ * quan
             End Select
 
             ' Despite the names, etot_min holds hours, etot_sec minutes and count seconds. For

@@ -23,6 +23,18 @@ Public Class TotalsTests
         f.Close()
     End Sub
 
+    ''' <summary>Elapsed time adds each row's delay and interval to its exposure, per frame.</summary>
+    <Fact>
+    Public Sub ElapsedTimeCountsEveryRowOnEveryTab()
+        Dim f = StartForm()
+        For camera = 0 To 7
+            Dim unit As String = If(camera = 0 OrElse camera = 3 OrElse camera = 5, """", "")
+            Assert.Equal("600 seconds, h:m:s (0:10:00)", Totals(f, camera, {"1", "2", "30" & unit, "10"}, {"2", "3", "60" & unit, "5"}))
+            Assert.Equal("655 seconds, h:m:s (0:10:55)", Find(Of Label)(f, "LabelElapsedTime").Text)
+        Next
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub NonNumericFrameCountShowsTheConversionMessage()
         Dim f = StartForm()

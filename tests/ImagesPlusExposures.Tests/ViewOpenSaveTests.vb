@@ -68,6 +68,8 @@ Public Class ViewOpenSaveTests
         Assert.Equal("Camera not supported: 'Camera Model=Other, Sequence Type=QSI Version 1,'", Status(f))
         Assert.Equal(0, Find(Of TabControl)(f, "TabControl1").SelectedIndex)
         Assert.Equal({"0", "5", "", "", "800", "", "Light", "", "Raw", ""}, Row(g, 0))
+        Click(f, "ButtonView")
+        Assert.StartsWith("Camera Model=CANON EOS DIGITAL REBEL XS, Sequence Type=Preset Speed Version 3," & vbCrLf, ViewText())
         f.Close()
         File.Delete(path)
     End Sub
