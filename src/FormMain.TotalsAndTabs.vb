@@ -308,7 +308,7 @@ Partial Public Class FormMain
                 ComboBoxExp.Visible = True
                 ButtonSetExp.Visible = True
             Case 1
-                CameraModel = Camera_Atek
+                CameraModel = Camera_Atik
                 ComboBoxExp.Visible = False
                 ButtonSetExp.Visible = False
             Case 2

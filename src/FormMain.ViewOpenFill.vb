@@ -214,7 +214,7 @@ Partial Public Class FormMain
                             Case Camera_Canon_XS
                                 DataGridView1.Rows.Clear()
                                 TabControl1.SelectedIndex = 0
-                            Case Camera_Atek
+                            Case Camera_Atik
                                 DataGridView2.Rows.Clear()
                                 TabControl1.SelectedIndex = 1
                             Case Camera_StarShoot

@@ -125,7 +125,7 @@ Partial Public Class FormMain
     ''' it stays a separate field.
     ''' </summary>
     Private Camera_Canon_XS As String = "Camera Model=CANON EOS DIGITAL REBEL XS, Sequence Type=Preset Speed Version 3,"
-    Private Camera_Atek As String = "Camera Model=HS, Sequence Type=QSI Version 1,"
+    Private Camera_Atik As String = "Camera Model=HS, Sequence Type=QSI Version 1,"
 
 
     ''' <summary>
