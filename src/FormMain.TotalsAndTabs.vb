@@ -7,13 +7,13 @@ Partial Public Class FormMain
         Dim exp_single As Single = 0
         Dim quan As Integer = 0
         Dim etotal As Integer
+        Dim etot_hr As Integer = 0
         Dim etot_min As Integer = 0
-        Dim etot_sec As Integer = 0
         Dim strE As String = ""
         Dim strQ As String = ""
         Dim etime As Integer = 0
         Dim eltime As Integer = 0
-        Dim count As Integer = 0
+        Dim etot_sec As Integer = 0
         Dim k As Integer = 0
         Dim nrow As Integer = NumRows()
         Dim last_row As Integer = LastRow()
@@ -182,20 +182,20 @@ Partial Public Class FormMain
                     etotal = etotal + exp * quan
             End Select
 
-            ' Despite the names, etot_min holds hours, etot_sec minutes and count seconds. For
+            ' etot_hr holds hours, etot_min minutes and etot_sec seconds. For
             ' example, 3725 gives 1, then 125 / 60 floors to 2, leaving 5, shown as "3725 seconds,
             ' h:m:s (1:02:05)".
-            etot_min = Int(etotal / 3600)
-            etot_sec = Int(Int((etotal - etot_min * 3600)) / 60)
-            count = etotal - etot_min * 3600 - etot_sec * 60
+            etot_hr = Int(etotal / 3600)
+            etot_min = Int((etotal - etot_hr * 3600) / 60)
+            etot_sec = etotal - etot_hr * 3600 - etot_min * 60
             ' The colons and the closing parenthesis in the format strings are copied as literal
             ' text, so only the hour field may exceed two digits.
-            LabelExpTime.Text = CStr(etotal) & " seconds, h:m:s (" & Format(etot_min, "0:") & Format(etot_sec, "00:") & Format(count, "00)")
+            LabelExpTime.Text = CStr(etotal) & " seconds, h:m:s (" & Format(etot_hr, "0:") & Format(etot_min, "00:") & Format(etot_sec, "00)")
 
-            etot_min = Int(etime / 3600)
-            etot_sec = Int(Int((etime - etot_min * 3600)) / 60)
-            eltime = etime - etot_min * 3600 - etot_sec * 60
-            LabelElapsedTime.Text = CStr(etime) & " seconds, h:m:s (" & Format(etot_min, "0:") & Format(etot_sec, "00:") & Format(eltime, "00)")
+            etot_hr = Int(etime / 3600)
+            etot_min = Int((etime - etot_hr * 3600) / 60)
+            eltime = etime - etot_hr * 3600 - etot_min * 60
+            LabelElapsedTime.Text = CStr(etime) & " seconds, h:m:s (" & Format(etot_hr, "0:") & Format(etot_min, "00:") & Format(eltime, "00)")
         Catch ex As Exception
             LabelExpTime.Text = ex.Message
         End Try
