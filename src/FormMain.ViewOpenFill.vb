@@ -10,152 +10,152 @@ Partial Public Class FormMain
     Private Sub UpdateView()
         Dim index As Integer
         Dim EndLine As Integer
-        Dim ExpString As String
+        Dim Separator As String
         Dim Num As Integer
 
         index = DataGridView1.RowCount
         EndLine = 2
-        ExpString = ""
+        Separator = ""
 
         FormView.TextBox1.Text = CameraModel & ControlChars.CrLf
         If DataGridView1.Rows(index - 1).Cells(0).Value <> "" Then
             EndLine = 1
         End If
         For Num = 0 To DataGridView1.RowCount - EndLine
-            FormView.TextBox1.Text = FormView.TextBox1.Text & ExpString & "Delay=" & DataGridView1.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView1.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView1.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView1.Rows(Num).Cells(3).Value & ", " & "ISO=" & DataGridView1.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView1.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView1.Rows(Num).Cells(6).Value & ", " & "Av=" & DataGridView1.Rows(Num).Cells(7).Value & ", " & "Quality=" & DataGridView1.Rows(Num).Cells(8).Value & ", " & "Focus=" & DataGridView1.Rows(Num).Cells(9).Value & ","
-            ExpString = ControlChars.CrLf
+            FormView.TextBox1.Text = FormView.TextBox1.Text & Separator & "Delay=" & DataGridView1.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView1.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView1.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView1.Rows(Num).Cells(3).Value & ", " & "ISO=" & DataGridView1.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView1.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView1.Rows(Num).Cells(6).Value & ", " & "Av=" & DataGridView1.Rows(Num).Cells(7).Value & ", " & "Quality=" & DataGridView1.Rows(Num).Cells(8).Value & ", " & "Focus=" & DataGridView1.Rows(Num).Cells(9).Value & ","
+            Separator = ControlChars.CrLf
         Next
 
     End Sub
     Private Sub UpdateView2()
         Dim index As Integer
         Dim EndLine As Integer
-        Dim ExpString As String
+        Dim Separator As String
         Dim Num As Integer
 
         index = DataGridView2.RowCount
         EndLine = 2
-        ExpString = ""
+        Separator = ""
 
         FormView.TextBox1.Text = CameraModel & ControlChars.CrLf
         If DataGridView2.Rows(index - 1).Cells(0).Value <> "" Then
             EndLine = 1
         End If
         For Num = 0 To DataGridView2.RowCount - EndLine
-            FormView.TextBox1.Text = FormView.TextBox1.Text & ExpString & "Delay=" & DataGridView2.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView2.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView2.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView2.Rows(Num).Cells(3).Value & ", " & "Gain=" & DataGridView2.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView2.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView2.Rows(Num).Cells(6).Value & ", " & "Filter=" & DataGridView2.Rows(Num).Cells(7).Value & ", " & "Bin=" & DataGridView2.Rows(Num).Cells(8).Value & ", " & "Size=" & DataGridView2.Rows(Num).Cells(9).Value & ", " & "Focus=" & DataGridView2.Rows(Num).Cells(10).Value & ","
-            ExpString = ControlChars.CrLf
+            FormView.TextBox1.Text = FormView.TextBox1.Text & Separator & "Delay=" & DataGridView2.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView2.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView2.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView2.Rows(Num).Cells(3).Value & ", " & "Gain=" & DataGridView2.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView2.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView2.Rows(Num).Cells(6).Value & ", " & "Filter=" & DataGridView2.Rows(Num).Cells(7).Value & ", " & "Bin=" & DataGridView2.Rows(Num).Cells(8).Value & ", " & "Size=" & DataGridView2.Rows(Num).Cells(9).Value & ", " & "Focus=" & DataGridView2.Rows(Num).Cells(10).Value & ","
+            Separator = ControlChars.CrLf
         Next
 
     End Sub
     Private Sub UpdateView3()
         Dim index As Integer
         Dim EndLine As Integer
-        Dim ExpString As String
+        Dim Separator As String
         Dim Num As Integer
 
         index = DataGridView3.RowCount
         EndLine = 2
-        ExpString = ""
+        Separator = ""
 
         FormView.TextBox1.Text = CameraModel & ControlChars.CrLf
         If DataGridView3.Rows(index - 1).Cells(0).Value <> "" Then
             EndLine = 1
         End If
         For Num = 0 To DataGridView3.RowCount - EndLine
-            FormView.TextBox1.Text = FormView.TextBox1.Text & ExpString & "Delay=" & DataGridView3.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView3.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView3.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView3.Rows(Num).Cells(3).Value & ", " & "Gain=" & DataGridView3.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView3.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView3.Rows(Num).Cells(6).Value & ", " & "Filter=" & DataGridView3.Rows(Num).Cells(7).Value & ", " & "Bin=" & DataGridView3.Rows(Num).Cells(8).Value & ", " & "Size=" & DataGridView3.Rows(Num).Cells(9).Value & ", " & "Focus=" & DataGridView3.Rows(Num).Cells(10).Value & ","
-            ExpString = ControlChars.CrLf
+            FormView.TextBox1.Text = FormView.TextBox1.Text & Separator & "Delay=" & DataGridView3.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView3.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView3.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView3.Rows(Num).Cells(3).Value & ", " & "Gain=" & DataGridView3.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView3.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView3.Rows(Num).Cells(6).Value & ", " & "Filter=" & DataGridView3.Rows(Num).Cells(7).Value & ", " & "Bin=" & DataGridView3.Rows(Num).Cells(8).Value & ", " & "Size=" & DataGridView3.Rows(Num).Cells(9).Value & ", " & "Focus=" & DataGridView3.Rows(Num).Cells(10).Value & ","
+            Separator = ControlChars.CrLf
         Next
 
     End Sub
     Private Sub UpdateView4()
         Dim index As Integer
         Dim EndLine As Integer
-        Dim ExpString As String
+        Dim Separator As String
         Dim Num As Integer
 
         index = DataGridView4.RowCount
         EndLine = 2
-        ExpString = ""
+        Separator = ""
 
         FormView.TextBox1.Text = CameraModel & ControlChars.CrLf
         If DataGridView4.Rows(index - 1).Cells(0).Value <> "" Then
             EndLine = 1
         End If
         For Num = 0 To DataGridView4.RowCount - EndLine
-            FormView.TextBox1.Text = FormView.TextBox1.Text & ExpString & "Delay=" & DataGridView4.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView4.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView4.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView4.Rows(Num).Cells(3).Value & ", " & "ISO=" & DataGridView4.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView4.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView4.Rows(Num).Cells(6).Value & ", " & "Av=" & DataGridView4.Rows(Num).Cells(7).Value & ", " & "Quality=" & DataGridView4.Rows(Num).Cells(8).Value & ", " & "Focus=" & DataGridView4.Rows(Num).Cells(9).Value & ","
-            ExpString = ControlChars.CrLf
+            FormView.TextBox1.Text = FormView.TextBox1.Text & Separator & "Delay=" & DataGridView4.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView4.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView4.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView4.Rows(Num).Cells(3).Value & ", " & "ISO=" & DataGridView4.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView4.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView4.Rows(Num).Cells(6).Value & ", " & "Av=" & DataGridView4.Rows(Num).Cells(7).Value & ", " & "Quality=" & DataGridView4.Rows(Num).Cells(8).Value & ", " & "Focus=" & DataGridView4.Rows(Num).Cells(9).Value & ","
+            Separator = ControlChars.CrLf
         Next
 
     End Sub
     Private Sub UpdateView5()
         Dim index As Integer
         Dim EndLine As Integer
-        Dim ExpString As String
+        Dim Separator As String
         Dim Num As Integer
 
         index = DataGridView5.RowCount
         EndLine = 2
-        ExpString = ""
+        Separator = ""
 
         FormView.TextBox1.Text = CameraModel & ControlChars.CrLf
         If DataGridView5.Rows(index - 1).Cells(0).Value <> "" Then
             EndLine = 1
         End If
         For Num = 0 To DataGridView5.RowCount - EndLine
-            FormView.TextBox1.Text = FormView.TextBox1.Text & ExpString & "Delay=" & DataGridView5.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView5.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView5.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView5.Rows(Num).Cells(3).Value & ", " & "Gain=" & DataGridView5.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView5.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView5.Rows(Num).Cells(6).Value & ", " & "Filter=" & DataGridView5.Rows(Num).Cells(7).Value & ", " & "Bin=" & DataGridView5.Rows(Num).Cells(8).Value & ", " & "Size=" & DataGridView5.Rows(Num).Cells(9).Value & ", " & "Focus=" & DataGridView5.Rows(Num).Cells(10).Value & ","
-            ExpString = ControlChars.CrLf
+            FormView.TextBox1.Text = FormView.TextBox1.Text & Separator & "Delay=" & DataGridView5.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView5.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView5.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView5.Rows(Num).Cells(3).Value & ", " & "Gain=" & DataGridView5.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView5.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView5.Rows(Num).Cells(6).Value & ", " & "Filter=" & DataGridView5.Rows(Num).Cells(7).Value & ", " & "Bin=" & DataGridView5.Rows(Num).Cells(8).Value & ", " & "Size=" & DataGridView5.Rows(Num).Cells(9).Value & ", " & "Focus=" & DataGridView5.Rows(Num).Cells(10).Value & ","
+            Separator = ControlChars.CrLf
         Next
 
     End Sub
     Private Sub UpdateView6()
         Dim index As Integer
         Dim EndLine As Integer
-        Dim ExpString As String
+        Dim Separator As String
         Dim Num As Integer
 
         index = DataGridView6.RowCount
         EndLine = 2
-        ExpString = ""
+        Separator = ""
 
         FormView.TextBox1.Text = CameraModel & ControlChars.CrLf
         If DataGridView6.Rows(index - 1).Cells(0).Value <> "" Then
             EndLine = 1
         End If
         For Num = 0 To DataGridView6.RowCount - EndLine
-            FormView.TextBox1.Text = FormView.TextBox1.Text & ExpString & "Delay=" & DataGridView6.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView6.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView6.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView6.Rows(Num).Cells(3).Value & ", " & "ISO=" & DataGridView6.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView6.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView6.Rows(Num).Cells(6).Value & ", " & "Av=" & DataGridView6.Rows(Num).Cells(7).Value & ", " & "Quality=" & DataGridView6.Rows(Num).Cells(8).Value & ", " & "Focus=" & DataGridView6.Rows(Num).Cells(9).Value & ","
-            ExpString = ControlChars.CrLf
+            FormView.TextBox1.Text = FormView.TextBox1.Text & Separator & "Delay=" & DataGridView6.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView6.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView6.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView6.Rows(Num).Cells(3).Value & ", " & "ISO=" & DataGridView6.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView6.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView6.Rows(Num).Cells(6).Value & ", " & "Av=" & DataGridView6.Rows(Num).Cells(7).Value & ", " & "Quality=" & DataGridView6.Rows(Num).Cells(8).Value & ", " & "Focus=" & DataGridView6.Rows(Num).Cells(9).Value & ","
+            Separator = ControlChars.CrLf
         Next
 
     End Sub
     Private Sub UpdateView7()
         Dim index As Integer
         Dim EndLine As Integer
-        Dim ExpString As String
+        Dim Separator As String
         Dim Num As Integer
 
         index = DataGridView7.RowCount
         EndLine = 2
-        ExpString = ""
+        Separator = ""
 
         FormView.TextBox1.Text = CameraModel & ControlChars.CrLf
         If DataGridView7.Rows(index - 1).Cells(0).Value <> "" Then
             EndLine = 1
         End If
         For Num = 0 To DataGridView7.RowCount - EndLine
-            FormView.TextBox1.Text = FormView.TextBox1.Text & ExpString & "Delay=" & DataGridView7.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView7.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView7.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView7.Rows(Num).Cells(3).Value & ", " & "Gain=" & DataGridView7.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView7.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView7.Rows(Num).Cells(6).Value & ", " & "Filter=" & DataGridView7.Rows(Num).Cells(7).Value & ", " & "Bin=" & DataGridView7.Rows(Num).Cells(8).Value & ", " & "Size=" & DataGridView7.Rows(Num).Cells(9).Value & ", " & "Focus=" & DataGridView7.Rows(Num).Cells(10).Value & ","
-            ExpString = ControlChars.CrLf
+            FormView.TextBox1.Text = FormView.TextBox1.Text & Separator & "Delay=" & DataGridView7.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView7.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView7.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView7.Rows(Num).Cells(3).Value & ", " & "Gain=" & DataGridView7.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView7.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView7.Rows(Num).Cells(6).Value & ", " & "Filter=" & DataGridView7.Rows(Num).Cells(7).Value & ", " & "Bin=" & DataGridView7.Rows(Num).Cells(8).Value & ", " & "Size=" & DataGridView7.Rows(Num).Cells(9).Value & ", " & "Focus=" & DataGridView7.Rows(Num).Cells(10).Value & ","
+            Separator = ControlChars.CrLf
         Next
 
     End Sub
     Private Sub UpdateView8()
         Dim index As Integer
         Dim EndLine As Integer
-        Dim ExpString As String
+        Dim Separator As String
         Dim Num As Integer
 
         index = DataGridView8.RowCount
         EndLine = 2
-        ExpString = ""
+        Separator = ""
 
         ' CameraModel is this tab's header, set by SetCameraModel or by the file last read.
         FormView.TextBox1.Text = CameraModel & ControlChars.CrLf
@@ -168,9 +168,9 @@ Partial Public Class FormMain
         For Num = 0 To DataGridView8.RowCount - EndLine
             ' Each line ends with ",", and ReadExpFile drops the empty piece after it. The key
             ' order must match the column order ReadExpFile reads back.
-            FormView.TextBox1.Text = FormView.TextBox1.Text & ExpString & "Delay=" & DataGridView8.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView8.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView8.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView8.Rows(Num).Cells(3).Value & ", " & "Gain=" & DataGridView8.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView8.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView8.Rows(Num).Cells(6).Value & ", " & "Filter=" & DataGridView8.Rows(Num).Cells(7).Value & ", " & "Bin=" & DataGridView8.Rows(Num).Cells(8).Value & ", " & "Size=" & DataGridView8.Rows(Num).Cells(9).Value & ", " & "Focus=" & DataGridView8.Rows(Num).Cells(10).Value & ","
+            FormView.TextBox1.Text = FormView.TextBox1.Text & Separator & "Delay=" & DataGridView8.Rows(Num).Cells(0).Value & ", " & "Interval=" & DataGridView8.Rows(Num).Cells(1).Value & ", " & "Exposure=" & DataGridView8.Rows(Num).Cells(2).Value & ", " & "Total=" & DataGridView8.Rows(Num).Cells(3).Value & ", " & "Gain=" & DataGridView8.Rows(Num).Cells(4).Value & ", " & "Prefix=" & DataGridView8.Rows(Num).Cells(5).Value & ", " & "Type=" & DataGridView8.Rows(Num).Cells(6).Value & ", " & "Filter=" & DataGridView8.Rows(Num).Cells(7).Value & ", " & "Bin=" & DataGridView8.Rows(Num).Cells(8).Value & ", " & "Size=" & DataGridView8.Rows(Num).Cells(9).Value & ", " & "Focus=" & DataGridView8.Rows(Num).Cells(10).Value & ","
             ' The separator goes only between lines, so the text has no trailing line break.
-            ExpString = ControlChars.CrLf
+            Separator = ControlChars.CrLf
         Next
 
     End Sub
@@ -180,14 +180,14 @@ Partial Public Class FormMain
         End If
     End Sub
     Private Sub ReadExpFile(ByVal File As String)
-        Dim Str1 As String
-        Dim Str2 As String
+        Dim LineText As String
+        Dim FileText As String
         Dim words() As String
         Dim word() As String
         Dim index As Integer
         Dim LineCount As Integer
 
-        Str1 = "" : Str2 = ""
+        LineText = "" : FileText = ""
         index = 0 : LineCount = 0
         ' There are eleven slots, 0 to 10, the width of the widest grids. A line with more than
         ' twelve comma pieces throws, and the Catch ends the read.
@@ -200,11 +200,11 @@ Partial Public Class FormMain
             ' may read non-ASCII text wrongly.
             Using sr As New StreamReader(File, System.Text.Encoding.Default)
                 While Not sr.EndOfStream
-                    Str1 = sr.ReadLine
-                    words = Split(Str1, ",")
+                    LineText = sr.ReadLine
+                    words = Split(LineText, ",")
 
                     If LineCount = 0 Then
-                        CameraModel = Str1
+                        CameraModel = LineText
                         ' The match is against the whole first line, so any extra character, such
                         ' as a trailing space, lands in Case Else.
                         Select Case CameraModel
@@ -280,13 +280,13 @@ Partial Public Class FormMain
 
                     ' The raw file, header included, is rebuilt here. It replaces the view text
                     ' only after the last line is read.
-                    Str2 = Str2 & Str1 & ControlChars.CrLf
+                    FileText = FileText & LineText & ControlChars.CrLf
                     LineCount += 1
 
                 End While
                 sr.Close()
 
-                FormView.TextBox1.Text = Str2
+                FormView.TextBox1.Text = FileText
             End Using
 
         Catch ex As Exception
