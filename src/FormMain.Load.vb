@@ -43,19 +43,19 @@ Partial Public Class FormMain
         StatusLabel1.Text = ""
 
         ' Default values fill cells in column order, so the count and order must follow this
-        ' grid's columns. ZWO rows have 10 values and filter-wheel rows have 11.
-        Dim ZWO_Row As String() = New String() {"0", "5", "", "", "800", "", "Light", "", "Raw", ""}
-        DataGridView6.Rows.Add(ZWO_Row)
+        ' grid's columns. Canon rows have 10 values and filter-wheel rows have 11.
+        Dim Canon_Row As String() = New String() {"0", "5", "", "", "800", "", "Light", "", "Raw", ""}
+        DataGridView6.Rows.Add(Canon_Row)
         ' Puts the first row's third column in focus. That column must be visible, or setting
         ' CurrentCell throws.
         DataGridView6.CurrentCell = DataGridView6(2, 0)
 
-        ZWO_Row = New String() {"0", "5", "", "", "800", "", "Light", "", "Raw", ""}
-        DataGridView4.Rows.Add(ZWO_Row)
+        Canon_Row = New String() {"0", "5", "", "", "800", "", "Light", "", "Raw", ""}
+        DataGridView4.Rows.Add(Canon_Row)
         DataGridView4.CurrentCell = DataGridView4(2, 0)
 
-        ZWO_Row = New String() {"0", "5", "", "", "800", "", "Light", "", "Raw", ""}
-        DataGridView1.Rows.Add(ZWO_Row)
+        Canon_Row = New String() {"0", "5", "", "", "800", "", "Light", "", "Raw", ""}
+        DataGridView1.Rows.Add(Canon_Row)
         DataGridView1.CurrentCell = DataGridView1(2, 0)
 
         Dim Cfw_Row As String() = New String() {"0", "0", "", "", "", "", "Light", "", "1 x 1", "Full", ""}
@@ -86,8 +86,8 @@ Partial Public Class FormMain
             gn.Items.Add(s)
         Next
 
-        ZWO_Row = New String() {"0", "0", "", "", "", "", "Light", "", " 1 x 1 ", "Full", ""}
-        DataGridView8.Rows.Add(ZWO_Row)
+        Cfw_Row = New String() {"0", "0", "", "", "", "", "Light", "", " 1 x 1 ", "Full", ""}
+        DataGridView8.Rows.Add(Cfw_Row)
         DataGridView8.CurrentCell = DataGridView8(2, 0)
 
         Camera = My.Settings.Camera
