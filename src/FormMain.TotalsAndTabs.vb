@@ -190,12 +190,12 @@ Partial Public Class FormMain
             etot_sec = etotal - etot_hr * 3600 - etot_min * 60
             ' The colons and the closing parenthesis in the format strings are copied as literal
             ' text, so only the hour field may exceed two digits.
-            LabelExpTime.Text = CStr(etotal) & " seconds, h:m:s (" & Format(etot_hr, "0:") & Format(etot_min, "00:") & Format(etot_sec, "00)")
+            LabelExpTime.Text = etotal & " seconds, h:m:s (" & Format(etot_hr, "0:") & Format(etot_min, "00:") & Format(etot_sec, "00)")
 
             etot_hr = Int(etime / 3600)
             etot_min = Int((etime - etot_hr * 3600) / 60)
             eltime = etime - etot_hr * 3600 - etot_min * 60
-            LabelElapsedTime.Text = CStr(etime) & " seconds, h:m:s (" & Format(etot_hr, "0:") & Format(etot_min, "00:") & Format(eltime, "00)")
+            LabelElapsedTime.Text = etime & " seconds, h:m:s (" & Format(etot_hr, "0:") & Format(etot_min, "00:") & Format(eltime, "00)")
         Catch ex As Exception
             LabelExpTime.Text = ex.Message
         End Try
